@@ -13,11 +13,11 @@ Public Class StartTests
     End Sub
 
     <Theory>
-    <InlineData("Label15")>
-    <InlineData("Label23")>
-    Public Sub LinkShowsItsPageAndZurueckShowsTheOverviewAgain(link As String)
+    <InlineData("Label15", "Folgen_und_Reihen15")>
+    <InlineData("Label23", "Folgen_und_Reihen23")>
+    Public Sub LinkShowsItsPageAndZurueckShowsTheOverviewAgain(link As String, name As String)
         Dim page = Open(Of Form)(Forms.Folgen_und_Reihen0.Controls(link))
-        Assert.True(page.Visible)
+        Assert.Equal(name, page.Name)
         Assert.False(Forms.Folgen_und_Reihen0.Visible)
         Raise(page.Controls("Label4"), "Click")
         Assert.True(Forms.Folgen_und_Reihen0.Visible)
