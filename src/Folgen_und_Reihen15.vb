@@ -213,7 +213,7 @@ Public Class Folgen_und_Reihen15
 
         If e.KeyChar = Chr(13) Then
             ' The box takes three characters (MaxLength 3), which fits this answer.
-            If Eintrag5.Text = "539" Then
+            If Eintrag5.Text = "537" Then
                 MsgBox("Richtig")
 
                 Eintrag5.ReadOnly = True
@@ -226,7 +226,7 @@ Public Class Folgen_und_Reihen15
 
                 Else
                     MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                    Eintrag5.Text = "539"
+                    Eintrag5.Text = "537"
 
                     Eintrag5.ReadOnly = True
                     Loesung5.Visible = True

@@ -38,8 +38,8 @@ Public Class Page15Tests
     End Sub
 
     <Theory>
-    <InlineData("Aufgabe3", "Text3", "Eintrag3", "Loesung3", "9", "9", "Richtig", "a) In einem Gefäß")>
-    <InlineData("Aufgabe5", "Text5", "Eintrag5", "Loesung5", "540", "539", "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "a) Eine Uhr")>
+    <InlineData("Aufgabe3", "Text3", "Eintrag3", "Loesung3", "8", "9", "Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.", "a) In einem Gefäß")>
+    <InlineData("Aufgabe5", "Text5", "Eintrag5", "Loesung5", "537", "537", "Richtig", "a) Eine Uhr")>
     Public Sub Aufgabe120And122ShowTheirTextAndCheckTheAnswer(title As String, text As String, box As String, loesung As String, typed As String, shown As String, message As String, start As String)
         Raise(page.Controls(title), "Click")
         Assert.StartsWith(start, page.Controls(text).Text)
