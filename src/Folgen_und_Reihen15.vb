@@ -19,7 +19,7 @@ Public Class Folgen_und_Reihen15
     Private newpoint As New Point
 
 
-    Private Sub Folgen_und_Reihen8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Folgen_und_Reihen15_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         a = 0
 
     End Sub

@@ -10,7 +10,7 @@ Public Class Folgen_und_Reihen23
     Dim x, y As Integer
     Dim newpoint As New Point
 
-    Private Sub Folgen_und_Reihen8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Folgen_und_Reihen23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         a = 0
     End Sub
 
