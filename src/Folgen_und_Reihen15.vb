@@ -143,8 +143,8 @@ Public Class Folgen_und_Reihen15
     End Sub
     Private Sub Eintrag1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag1.KeyPress
 
-        ' Chr(13) is Enter. Nothing is checked until Enter is pressed.
-        If e.KeyChar = Chr(13) Then
+        ' Enter gives ControlChars.Cr. Nothing is checked until Enter is pressed.
+        If e.KeyChar = ControlChars.Cr Then
             ' The text must match exactly, with a decimal comma and no spaces. "62.35" or " 62,35"
             ' counts as wrong and is overwritten. MaxLength 5 on the box fits this answer.
             If Eintrag1.Text = "62,35" Then
@@ -181,7 +181,7 @@ Public Class Folgen_und_Reihen15
 
     Private Sub Eintrag3_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag3.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The box takes one character (MaxLength 1), so only a single-digit answer can match.
             If Eintrag3.Text = "9" Then
                 MsgBox("Richtig")
@@ -211,7 +211,7 @@ Public Class Folgen_und_Reihen15
     End Sub
     Private Sub Eintrag5_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag5.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The box takes three characters (MaxLength 3), which fits this answer.
             If Eintrag5.Text = "537" Then
                 MsgBox("Richtig")

@@ -48,7 +48,7 @@ Public Class Folgen_und_Reihen23
 
     Private Sub Eintrag1_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag1.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' The answer is checked by exact text match with a comma decimal, so "22.2" or "22,20"
             ' counts as wrong and gets overwritten. Eintrag1 accepts at most 4 characters.
             If Eintrag1.Text = "22,2" Then

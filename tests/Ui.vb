@@ -47,7 +47,7 @@ Public MustInherit Class Ui
                                     Next
                                 End Sub
         closer.Start()
-        Raise(box, "KeyPress", New KeyPressEventArgs(Chr(13)))
+        Raise(box, "KeyPress", New KeyPressEventArgs(ControlChars.Cr))
         closer.Dispose()
         Return message
     End Function
