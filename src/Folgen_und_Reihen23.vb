@@ -68,8 +68,7 @@ Public Class Folgen_und_Reihen23
 
             ' Bild1 is hidden after any non-empty entry, right or wrong. An empty entry leaves it
             ' as it was.
-            If Eintrag1.Text = "" Then
-            Else
+            If Eintrag1.Text <> "" Then
                 Bild1.Visible = False
             End If
         End If
